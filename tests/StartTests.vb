@@ -1,4 +1,4 @@
-'Each Main runs on a fresh thread of its own: My.Application is one per thread.
+'Each Main runs on a fresh thread of its own (My.Application is one per thread); in one class, xunit runs them one after another.
 Public Class StartTests
 
     Private shown As Global.System.Windows.Forms.Form
